@@ -1,0 +1,57 @@
+Partial Class fMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbStart As MaskedTextBox
+    Friend WithEvents ssStatus As StatusStrip
+    Friend WithEvents tsslConnection As ToolStripStatusLabel
+    Friend WithEvents tsslReceived As ToolStripStatusLabel
+    Friend WithEvents bSend As Button
+    Friend WithEvents tStatus As Timer
+    Friend WithEvents bIP As Button
+    Friend WithEvents bStop As Button
+    Friend WithEvents pbITS As PictureBox
+    Friend WithEvents TbTime1 As MaskedTextBox
+    Friend WithEvents TbTime2 As MaskedTextBox
+    Friend WithEvents TbTime3 As MaskedTextBox
+    Friend WithEvents TbTime4 As MaskedTextBox
+    Friend WithEvents TbTime5 As MaskedTextBox
+    Friend WithEvents TbTime6 As MaskedTextBox
+    Friend WithEvents TbCountDown6 As MaskedTextBox
+    Friend WithEvents TbCountDown5 As MaskedTextBox
+    Friend WithEvents TbCountDown4 As MaskedTextBox
+    Friend WithEvents TbCountDown3 As MaskedTextBox
+    Friend WithEvents TbCountDown2 As MaskedTextBox
+    Friend WithEvents TbCountDown1 As MaskedTextBox
+    Friend WithEvents TCountDown As Timer
+    Friend WithEvents CbAlert1 As CheckBox
+    Friend WithEvents CbAlert2 As CheckBox
+    Friend WithEvents CbAlert3 As CheckBox
+    Friend WithEvents CbAlert4 As CheckBox
+    Friend WithEvents CbAlert5 As CheckBox
+    Friend WithEvents CbAlert6 As CheckBox
+    Friend WithEvents BackgroundWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TbPlus6 As MaskedTextBox
+    Friend WithEvents TbPlus5 As MaskedTextBox
+    Friend WithEvents TbPlus4 As MaskedTextBox
+    Friend WithEvents TbPlus3 As MaskedTextBox
+    Friend WithEvents TbPlus2 As MaskedTextBox
+    Friend WithEvents TbPlus1 As MaskedTextBox
+    Friend WithEvents LaPlus1 As Label
+    Friend WithEvents LaPlus2 As Label
+    Friend WithEvents LaPlus4 As Label
+    Friend WithEvents LaPlus3 As Label
+    Friend WithEvents LaPlus6 As Label
+    Friend WithEvents LaPlus5 As Label
+    Friend WithEvents LaPlus12 As Label
+    Friend WithEvents LaPlus11 As Label
+    Friend WithEvents LaPlus10 As Label
+    Friend WithEvents LaPlus9 As Label
+    Friend WithEvents LaPlus8 As Label
+    Friend WithEvents LaPlus7 As Label
+    Friend WithEvents TbPlus12 As MaskedTextBox
+    Friend WithEvents TbPlus11 As MaskedTextBox
+    Friend WithEvents TbPlus10 As MaskedTextBox
+    Friend WithEvents TbPlus9 As MaskedTextBox
+    Friend WithEvents TbPlus8 As MaskedTextBox
+    Friend WithEvents TbPlus7 As MaskedTextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class fMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CbAlert12 As CheckBox
+    Friend WithEvents CbAlert11 As CheckBox
+    Friend WithEvents CbAlert10 As CheckBox
+    Friend WithEvents CbAlert9 As CheckBox
+    Friend WithEvents CbAlert8 As CheckBox
+    Friend WithEvents CbAlert7 As CheckBox
+    Friend WithEvents TbCountDown12 As MaskedTextBox
+    Friend WithEvents TbCountDown11 As MaskedTextBox
+    Friend WithEvents TbCountDown10 As MaskedTextBox
+    Friend WithEvents TbCountDown9 As MaskedTextBox
+    Friend WithEvents TbCountDown8 As MaskedTextBox
+    Friend WithEvents TbCountDown7 As MaskedTextBox
+    Friend WithEvents TbTime12 As MaskedTextBox
+    Friend WithEvents TbTime11 As MaskedTextBox
+    Friend WithEvents TbTime10 As MaskedTextBox
+    Friend WithEvents TbTime9 As MaskedTextBox
+    Friend WithEvents TbTime8 As MaskedTextBox
+    Friend WithEvents TbTime7 As MaskedTextBox
+    Friend WithEvents LaPlus14 As Label
+    Friend WithEvents LaPlus13 As Label
+    Friend WithEvents TbPlus14 As MaskedTextBox
+    Friend WithEvents TbPlus13 As MaskedTextBox
+    Friend WithEvents CbAlert15 As CheckBox
+    Friend WithEvents CbAlert14 As CheckBox
+    Friend WithEvents CbAlert13 As CheckBox
+    Friend WithEvents TbCountDown15 As MaskedTextBox
+    Friend WithEvents TbCountDown14 As MaskedTextBox
+    Friend WithEvents TbCountDown13 As MaskedTextBox
+    Friend WithEvents TbTime15 As MaskedTextBox
+    Friend WithEvents TbTime14 As MaskedTextBox
+    Friend WithEvents TbTime13 As MaskedTextBox
+    Friend WithEvents LaInfo1 As TextBox
+    Friend WithEvents LaInfo2 As TextBox
+    Friend WithEvents LaInfo3 As TextBox
+    Friend WithEvents LaInfo4 As TextBox
+    Friend WithEvents LaInfo5 As TextBox
+    Friend WithEvents LaInfo6 As TextBox
+    Friend WithEvents LaInfo7 As TextBox
+    Friend WithEvents LaInfo8 As TextBox
+    Friend WithEvents LaInfo9 As TextBox
+    Friend WithEvents LaInfo10 As TextBox
+    Friend WithEvents LaInfo11 As TextBox
+    Friend WithEvents LaInfo12 As TextBox
+    Friend WithEvents LaInfo13 As TextBox
+    Friend WithEvents LaInfo14 As TextBox
+    Friend WithEvents LaInfo15 As TextBox
+    Friend WithEvents CbProfile As ComboBox
+    Friend WithEvents BuNewProfile As Button
+End Class
