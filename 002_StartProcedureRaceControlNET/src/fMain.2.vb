@@ -34,6 +34,30 @@ Partial Public Class fMain
         End Try
     End Sub
 
+    Private Sub TbTime_TextChanged(sender As Object, e As EventArgs) Handles TbTime15.TextChanged, TbTime14.TextChanged, TbTime13.TextChanged, TbTime12.TextChanged, TbTime11.TextChanged, TbTime10.TextChanged, TbTime9.TextChanged, TbTime8.TextChanged, TbTime7.TextChanged, TbTime6.TextChanged, TbTime5.TextChanged, TbTime4.TextChanged, TbTime3.TextChanged, TbTime2.TextChanged, TbTime1.TextChanged
+        ' The Tag of each time box holds its step index.
+        TbTime_TextChanged(CInt(sender.Tag))
+    End Sub
+
+    ''' <summary>
+    ''' The start time is the selected profile's and the first step's time. Outside edit mode a step
+    ''' without a title is hidden with the gap that leads to it.
+    ''' </summary>
+    Private Sub tbStart_TextChanged(sender As Object, e As EventArgs) Handles tbStart.TextChanged
+        If TbTime(1) Is Nothing Then Return
+        If CbProfile.SelectedItem IsNot Nothing Then GlobalDatas.Profiles(CbProfile.SelectedItem).StartTime = tbStart.Text
+        For N As Integer = 1 To 15
+            Dim Shown As Boolean = Edit OrElse LaInfo(N).Text <> ""
+            LaInfo(N).Visible = Shown
+            TbTime(N).Visible = Shown
+            TbCountDown(N).Visible = Shown
+            If N > 1 Then TbPlus(N - 1).Visible = Shown : LaPlus(N - 1).Visible = Shown
+            If Not Edit Then CbAlert(N).Visible = False : CbShow(N).Visible = False
+        Next
+        TbTime(1).Text = ""
+        TbTime(1).Text = tbStart.Text
+    End Sub
+
     ''' <summary>
     ''' draw the selected items in the comboboxe
     ''' </summary>
@@ -250,7 +274,7 @@ Partial Public Class fMain
                 Dim buffer As Byte() = msg.ToByteArray()
                 Try
                     Await STREAM.WriteAsync(buffer, 0, buffer.Length)
-                Catch ex As IO.IOException
+                Catch ex As System.IO.IOException
                 Catch ex As ObjectDisposedException
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
@@ -276,7 +300,7 @@ Partial Public Class fMain
                 Dim buffer As Byte() = msg.ToByteArray()
                 Try
                     Await STREAM.WriteAsync(buffer, 0, buffer.Length)
-                Catch ex As IO.IOException
+                Catch ex As System.IO.IOException
                 Catch ex As ObjectDisposedException
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)

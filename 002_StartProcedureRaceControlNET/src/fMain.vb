@@ -81,7 +81,40 @@ Partial Public Class fMain
 
     Public Sub New()
         InitializeComponent()
+        For N As Integer = 1 To 15
+            LaInfo(N) = Controls("LaInfo" & N)
+            TbTime(N) = Controls("TbTime" & N)
+            TbCountDown(N) = Controls("TbCountDown" & N)
+            CbAlert(N) = Controls("CbAlert" & N)
+            CbShow(N) = Controls("CbShow" & N)
+            If N < 15 Then LaPlus(N) = Controls("LaPlus" & N) : TbPlus(N) = Controls("TbPlus" & N)
+        Next
+        Try
+            GlobalDatas.Profiles = CSerialization.Deserialize(Of List(Of CProfile))("Profiles").ToDictionary(Function(P) P.Name)
+        Catch ex As Exception
+        End Try
+        CbProfile.Items.AddRange(GlobalDatas.Profiles.Keys.ToArray)
+        tbStart_TextChanged(Me, New EventArgs())
     End Sub
+
+    Friend Shared Function NewLicense() As CsLicense
+        Return New CsLicense(My.Settings.ApplicationID, My.Settings.PrivateKey, My.Settings.PublicKey, My.Settings.RandomKey)
+    End Function
+
+    ''' <summary>
+    ''' Activates the saved license key and keeps the random key that the activation gives.
+    ''' </summary>
+    Public Function ActivateLicense() As Boolean
+        Try
+            If License Is Nothing Then License = NewLicense()
+            If Not License.Activate(My.Settings.LicenseKey) Then Return False
+            My.Settings.RandomKey = License.RandomKey
+            My.Settings.Save()
+            Return License.Valid
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
