@@ -11,13 +11,18 @@ Public Class StartTests
                                 Activated = GlobalDatas.Main.ActivateLicense
                                 Splash.Close()
                             End Sub)
-        Answer(Of fMain)(Sub(F) F.Close())
+        Dim Opened As Boolean = False
+        Dim Guard As Timer = Answer(Of fMain)(Sub(F)
+                                                   Opened = True
+                                                   F.Close()
+                                               End Sub)
         Program.Main()
+        Guard.Dispose()
         Assert.Equal("License is not activated", Status)
         Assert.Equal("Please enter a valid license key", Validity)
         Assert.True(KeyAsked)
         Assert.False(Activated)
-        Assert.False(GlobalDatas.Main.Visible)
+        Assert.False(Opened)
         Assert.True(GlobalDatas.Main.License Is Nothing OrElse Not GlobalDatas.Main.License.Valid)
     End Sub
 

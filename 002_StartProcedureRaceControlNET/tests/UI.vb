@@ -53,7 +53,7 @@ Module UI
     ''' <summary>
     ''' Once a form of type T is open, hands it to Act; for the modal dialogs that a click opens.
     ''' </summary>
-    Sub Answer(Of T As Form)(ByVal Act As Action(Of T))
+    Function Answer(Of T As Form)(ByVal Act As Action(Of T)) As Timer
         Dim Ticker As New Timer With {.Interval = 50}
         AddHandler Ticker.Tick, Sub()
                                     Dim Dialog As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(D) D.Visible)
@@ -62,7 +62,8 @@ Module UI
                                     Act(Dialog)
                                 End Sub
         Ticker.Start()
-    End Sub
+        Return Ticker
+    End Function
 
     Function Field(ByVal F As Object, ByVal Name As String) As Object
         Return F.GetType.GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
