@@ -160,6 +160,7 @@ Partial Public Class fMain
                 LaInfo(N).Text = ""
             Next
             CbProfile.Items.AddRange(GlobalDatas.Profiles.Keys.ToArray)
+            CSerialization.Serialize(GlobalDatas.Profiles.Values.ToList, "Profiles")
             tbStart_TextChanged(Me, New EventArgs())
         End If
     End Sub
