@@ -13,9 +13,12 @@ Partial Public Class fMain
         ' Any time change marks the procedure as unsent until the server answers again.
         tsslReceived.Text = "Procedure not sended"
         Try 'try catch for not view the conversion
+            If TbTime(Index) Is Nothing Then Return
+            ' A new time clears the step's alert and flash, unless the step has already passed.
+            VoiceDone(Index) = TimeLeft(Index) <= TimeSpan.Zero
+            FlashDone(Index) = VoiceDone(Index)
             ' The last step has no following time box to fill.
             If Index >= 15 Then Return
-            If TbTime(Index) Is Nothing Then Return
             Dim P() As String = TbTime(Index).Text.Split(":")
             ' Text that does not split into three numeric parts stops here or throws inside the
             ' Try, and the next box is left unchanged.
@@ -262,6 +265,57 @@ Partial Public Class fMain
     End Sub
 
     Private Delegate Sub TbCoundownDelegate(ByVal I As Integer, ByVal C As Color)
+
+    ''' <summary>
+    ''' Time left until the step's time today; zero when the step has no complete time.
+    ''' </summary>
+    Private Function TimeLeft(ByVal Index As Integer) As TimeSpan
+        If Not TbTime(Index).MaskFull Then Return TimeSpan.Zero
+        Dim P() As String = TbTime(Index).Text.Split(":")
+        Return Today.Add(New TimeSpan(CInt(P(0)), CInt(P(1)), CInt(P(2)))) - Now
+    End Function
+
+    ''' <summary>
+    ''' Each second every step counts down; a step that is reached speaks its title if its alert is
+    ''' on, and flashes its countdown, once each.
+    ''' </summary>
+    Private Sub TCountDown_Tick(sender As Object, e As EventArgs) Handles TCountDown.Tick
+        Dim Flash As New List(Of Integer)
+        For N As Integer = 1 To 15
+            Dim Left As TimeSpan = TimeLeft(N)
+            If Left > TimeSpan.Zero Then
+                TbCountDown(N).Text = Left.ToString("hh\:mm\:ss")
+                Continue For
+            End If
+            TbCountDown(N).Text = ""
+            If Not VoiceDone(N) Then
+                VoiceDone(N) = True
+                If CbAlert(N).Checked Then synthVoice.SpeakAsync(LaInfo(N).Text)
+            End If
+            ' A step reached while an earlier flash still runs waits for the next tick.
+            If Not FlashDone(N) AndAlso Not BackgroundWorker.IsBusy Then
+                FlashDone(N) = True
+                Flash.Add(N)
+            End If
+        Next
+        If Flash.Count > 0 Then BackgroundWorker.RunWorkerAsync(Flash)
+    End Sub
+
+    ''' <summary>
+    ''' Alternates the colours of the reached steps' countdowns, on the form's thread.
+    ''' </summary>
+    Private Sub BackgroundWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker.DoWork
+        For K As Integer = 1 To 6
+            For Each I As Integer In e.Argument
+                Invoke(New TbCoundownDelegate(AddressOf SetCountDownColor), I, If(K Mod 2 = 1, Color.Red, Color.Black))
+            Next
+            Threading.Thread.Sleep(250)
+        Next
+    End Sub
+
+    Private Sub SetCountDownColor(ByVal I As Integer, ByVal C As Color)
+        TbCountDown(I).BackColor = C
+    End Sub
 
     Private Async Sub bSend_Click(sender As Object, e As EventArgs) Handles bSend.Click
         Try

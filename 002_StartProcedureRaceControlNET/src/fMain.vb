@@ -95,6 +95,10 @@ Partial Public Class fMain
         End Try
         CbProfile.Items.AddRange(GlobalDatas.Profiles.Keys.ToArray)
         tbStart_TextChanged(Me, New EventArgs())
+        Try
+            If My.Settings.Voice <> "" Then synthVoice.SelectVoice(My.Settings.Voice)
+        Catch ex As Exception
+        End Try
     End Sub
 
     Friend Shared Function NewLicense() As CsLicense
