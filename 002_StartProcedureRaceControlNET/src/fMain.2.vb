@@ -227,6 +227,7 @@ Partial Public Class fMain
     ''' connect the application with the server
     ''' </summary>
     Private Async Sub Connect()
+        Connecting = True
         Try 'Try catch because when the foam must be closed , an exception occur
             client = New TcpClient
             Await client.ConnectAsync(Net.IPAddress.Parse(My.Settings.IP), portNumber)
@@ -261,7 +262,41 @@ Partial Public Class fMain
             ' This runs on every exit path, so after a failure or disconnect, Send and Stop find
             ' the client not connected and return.
             client.Close()
+            Connecting = False
         End Try
+    End Sub
+
+    Private Sub fMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Connect()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the connection to the display server and, without one, starts connecting again.
+    ''' </summary>
+    Private Sub tStatus_Tick(sender As Object, e As EventArgs) Handles tStatus.Tick
+        If client?.Client?.Connected Then
+            tsslConnection.Text = "Connected to " & My.Settings.IP
+        Else
+            tsslConnection.Text = "Not connected to " & My.Settings.IP
+            If Not Connecting Then Connect()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The display server's address and the voice.
+    ''' </summary>
+    Private Sub bIP_Click(sender As Object, e As EventArgs) Handles bIP.Click
+        AskIP.Answer = My.Settings.IP
+        AskIP.Voices = synthVoice.GetInstalledVoices.Select(Function(V) V.VoiceInfo.Name).ToList
+        AskIP.Voice = My.Settings.Voice
+        If AskIP.ShowDialog = DialogResult.OK Then
+            My.Settings.IP = AskIP.Answer
+            My.Settings.Voice = AskIP.Voice
+            My.Settings.Save()
+            If AskIP.Voice <> "" Then synthVoice.SelectVoice(AskIP.Voice)
+            ' Closing the running connection ends it, and the status check connects to the new address.
+            If Connecting Then client.Close() Else Connect()
+        End If
     End Sub
 
     Private Delegate Sub TbCoundownDelegate(ByVal I As Integer, ByVal C As Color)

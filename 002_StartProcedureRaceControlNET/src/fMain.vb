@@ -35,6 +35,10 @@ Partial Public Class fMain
     Dim portNumber As Integer = 55001
     Dim client As TcpClient
     Dim received As New List(Of Byte)
+    ''' <summary>
+    ''' True from the start of Connect until it ends, so that only one runs at a time.
+    ''' </summary>
+    Dim Connecting As Boolean = False
 
     Dim synthVoice As New SpeechSynthesizer()
 

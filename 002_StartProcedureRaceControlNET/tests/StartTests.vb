@@ -18,6 +18,7 @@ Public Class StartTests
                                                End Sub)
         Program.Main()
         Guard.Dispose()
+        GlobalDatas.Main.Dispose()
         Assert.Equal("License is not activated", Status)
         Assert.Equal("Please enter a valid license key", Validity)
         Assert.True(KeyAsked)

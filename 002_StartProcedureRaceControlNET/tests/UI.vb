@@ -19,6 +19,12 @@ Module UI
         Return F
     End Function
 
+    ReadOnly Property Settings As Start_Procedure_Race_Control_NET.My.MySettings
+        Get
+            Return Start_Procedure_Race_Control_NET.My.MySettings.Default
+        End Get
+    End Property
+
     Function Profile(ByVal Name As String, ByVal StartTime As String, ParamArray Titles() As String) As CProfile
         Dim P As New CProfile(Name) With {.StartTime = StartTime}
         For N As Integer = 1 To Titles.Length
@@ -59,6 +65,8 @@ Module UI
                                     Dim Dialog As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(D) D.Visible)
                                     If Dialog Is Nothing Then Return
                                     Ticker.Dispose()
+                                    ' With no window manager to activate the dialog, the test does.
+                                    If Form.ActiveForm IsNot Dialog Then GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Dialog, {EventArgs.Empty})
                                     Act(Dialog)
                                 End Sub
         Ticker.Start()
