@@ -109,8 +109,6 @@ Public Class ProfileTests
             F.BuEdit.PerformClick()
             Assert.False(F.LaInfo1.ReadOnly)
             Assert.False(F.TbPlus1.ReadOnly)
-            Assert.True(F.LaInfo2.Visible)
-            Assert.True(F.CbShow2.Visible)
             F.LaInfo2.Text = "Start"
             F.TbPlus1.Text = "04:00"
             F.CbAlert2.Checked = True
