@@ -1,10 +1,5 @@
 Public Class ProfileTests
 
-    Private Shared Function Restart() As fMain
-        GlobalDatas.Profiles = New Dictionary(Of String, CProfile)
-        Return New fMain
-    End Function
-
     <Fact>
     Sub ChoosingAProfileFillsTheWindow()
         Using F As fMain = NewMain()

@@ -35,8 +35,7 @@ Public Class StartTests
             P.Alert(1) = True
             CSerialization.Serialize(New List(Of CProfile) From {P}, "Profiles")
         End Using
-        GlobalDatas.Profiles = New Dictionary(Of String, CProfile)
-        Using F As New fMain
+        Using F As fMain = Restart()
             Assert.Equal({"Race 1"}, F.CbProfile.Items.Cast(Of String))
             Dim Back As CProfile = GlobalDatas.Profiles("Race 1")
             Assert.Equal("10:00:00", Back.StartTime)

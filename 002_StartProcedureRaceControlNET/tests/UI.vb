@@ -19,6 +19,14 @@ Module UI
         Return F
     End Function
 
+    ''' <summary>
+    ''' The program started again on the same profile folder.
+    ''' </summary>
+    Function Restart() As fMain
+        GlobalDatas.Profiles = New Dictionary(Of String, CProfile)
+        Return New fMain
+    End Function
+
     ReadOnly Property Settings As Start_Procedure_Race_Control_NET.My.MySettings
         Get
             Return Start_Procedure_Race_Control_NET.My.MySettings.Default
