@@ -241,12 +241,15 @@ Partial Public Class fMain
                 If read <= 0 Then
                     Exit While
                 End If
-                ' A message can arrive over several reads, so bytes build up until XMessage
-                ' reports a complete message.
+                ' A message can arrive over several reads, and a read can end one message and begin
+                ' the next, so bytes build up and each complete frame at their front, as long as
+                ' the payload length in bytes 1 to 4 gives, is taken off in turn.
                 received.AddRange(data.Take(read))
-                If XMessage.IsMessageComplete(received) Then
-                    Dim XM = XMessage.FromByteArray(received.ToArray)
-                    received.Clear()
+                Do While received.Count > 5
+                    Dim Frame As Byte() = received.Take(BitConverter.ToInt32(received.ToArray, 1) + 6).ToArray
+                    If Not XMessage.IsMessageComplete(Frame) Then Exit Do
+                    received.RemoveRange(0, Frame.Length)
+                    Dim XM = XMessage.FromByteArray(Frame)
                     If XM.Element.Name = "TextMessage" Then
                         If XM.Element.@text1 = "ACK" Then
                             tsslReceived.Text = "Procedure received by server"
@@ -254,7 +257,7 @@ Partial Public Class fMain
                             tsslReceived.Text = XM.Element.@text1
                         End If
                     End If
-                End If
+                Loop
             End While
         Catch ex As ObjectDisposedException 'when the form is closing while we waiting for read message, we finished the function
         Catch ex As Exception

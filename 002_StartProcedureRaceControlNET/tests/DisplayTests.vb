@@ -37,8 +37,12 @@ Public Class DisplayTests
         Return XElement.Parse(Frame.@text1)
     End Function
 
+    Private Shared Function Frame(ByVal Text As String) As Byte()
+        Return New XMessage(<TextMessage text1=<%= Text %>/>).ToByteArray
+    End Function
+
     Private Shared Sub Reply(ByVal Server As TcpClient, ByVal Text As String)
-        Dim Bytes As Byte() = New XMessage(<TextMessage text1=<%= Text %>/>).ToByteArray
+        Dim Bytes As Byte() = Frame(Text)
         Server.GetStream.Write(Bytes, 0, Bytes.Length)
     End Sub
 
@@ -58,6 +62,12 @@ Public Class DisplayTests
             Assert.True(WaitFor(Function() F.tsslReceived.Text = "Procedure received by server"))
             Reply(Server, "Screen 2 is off")
             Assert.True(WaitFor(Function() F.tsslReceived.Text = "Screen 2 is off"))
+            ' Two answers in one read, and a third that the same read begins and the next ends.
+            Dim Three As Byte() = Frame("Screen 1 is off").Concat(Frame("ACK")).Concat(Frame("Screen 3 is off")).ToArray
+            Server.GetStream.Write(Three, 0, Three.Length - 4)
+            Assert.True(WaitFor(Function() F.tsslReceived.Text = "Procedure received by server"))
+            Server.GetStream.Write(Three, Three.Length - 4, 4)
+            Assert.True(WaitFor(Function() F.tsslReceived.Text = "Screen 3 is off"))
         End Using
     End Sub
 

@@ -26,12 +26,16 @@ Module DisplayServer
                 Dim Read As Integer = Stream.Read(Data, 0, Data.Length)
                 If Read <= 0 Then Return
                 Received.AddRange(Data.Take(Read))
-                If XMessage.IsMessageComplete(Received) Then
-                    Dim Answer As String = Show(XMessage.FromByteArray(Received.ToArray))
-                    Received.Clear()
+                ' A read can end one frame and begin the next: each complete frame at the front,
+                ' as long as its payload length in bytes 1 to 4 gives, is taken off in turn.
+                Do While Received.Count > 5
+                    Dim Frame As Byte() = Received.Take(BitConverter.ToInt32(Received.ToArray, 1) + 6).ToArray
+                    If Not XMessage.IsMessageComplete(Frame) Then Exit Do
+                    Received.RemoveRange(0, Frame.Length)
+                    Dim Answer As String = Show(XMessage.FromByteArray(Frame))
                     Dim Reply As Byte() = New XMessage(<TextMessage text1=<%= Answer %>/>).ToByteArray
                     Stream.Write(Reply, 0, Reply.Length)
-                End If
+                Loop
             Loop
         End Using
     End Sub
