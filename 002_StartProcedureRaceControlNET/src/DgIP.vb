@@ -66,10 +66,10 @@ Public Class DgIP
     End Sub
 
     ''' <summary>
-    ''' Activated fires each time the form regains focus, so the text box and voice list are
-    ''' reloaded from Answer, Voices and Voice each time.
+    ''' Load fires each time the dialog is shown, so the text box and voice list are reloaded from
+    ''' Answer, Voices and Voice then, and keep what is typed when the dialog regains focus.
     ''' </summary>
-    Private Sub DgInput_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub DgIP_Load(sender As Object, e As EventArgs) Handles Me.Load
         TbAnswer.Text = Answer
         CbVoices.Items.Clear()
         CbVoices.Items.AddRange(Voices.ToArray)
@@ -91,7 +91,9 @@ Public Class DgIP
         If (Not e.State = Windows.Forms.DrawItemState.NoFocusRect) And (Not e.State = Windows.Forms.DrawItemState.ComboBoxEdit) Then
             e.Graphics.FillRectangle(Brushes.Black, rect)
         Else
-            e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(64, 64, 64)), rect)
+            Using Fill As New SolidBrush(Color.FromArgb(64, 64, 64))
+                e.Graphics.FillRectangle(Fill, rect)
+            End Using
         End If
 
         ' Texte de l'élément

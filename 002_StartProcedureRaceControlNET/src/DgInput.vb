@@ -14,8 +14,8 @@ Public Class DgInput
         Answer = ""
         Close()
     End Sub
-    Private Sub DgInput_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' This runs on every activation, so the box is emptied whenever the dialog regains focus.
+    Private Sub DgInput_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' This runs each time the dialog is shown, so the box starts empty and keeps what is typed.
         TbAnswer.Text = ""
     End Sub
 

@@ -20,7 +20,7 @@ Public Class DgQuestion
         Close()
     End Sub
 
-    Private Sub DgQuestion_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub DgQuestion_Load(sender As Object, e As EventArgs) Handles Me.Load
         LaQuestion.Text = Question
         TbAnswer.Text = ""
 

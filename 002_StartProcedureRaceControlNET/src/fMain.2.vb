@@ -76,7 +76,9 @@ Partial Public Class fMain
             If Not e.State = DrawItemState.NoFocusRect And Not e.State = DrawItemState.ComboBoxEdit Then
                 e.Graphics.FillRectangle(Brushes.Black, rect)
             Else
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(64, 64, 64)), rect)
+                Using Fill As New SolidBrush(Color.FromArgb(64, 64, 64))
+                    e.Graphics.FillRectangle(Fill, rect)
+                End Using
             End If
 
             Dim text As String = sender.Items(e.Index)

@@ -73,8 +73,6 @@ Module UI
                                     Dim Dialog As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(D) D.Visible)
                                     If Dialog Is Nothing Then Return
                                     Ticker.Dispose()
-                                    ' With no window manager to activate the dialog, the test does.
-                                    If Form.ActiveForm IsNot Dialog Then GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Dialog, {EventArgs.Empty})
                                     Act(Dialog)
                                 End Sub
         Ticker.Start()
