@@ -26,6 +26,18 @@ Public Class XMessage
         End If
     End Function
 
+    ''' <summary>
+    ''' Takes the complete frame at the front of the bytes off them and gives its message, or
+    ''' Nothing while that frame is incomplete. A read can end one frame and begin the next.
+    ''' </summary>
+    Public Shared Function TakeMessage(data As List(Of Byte)) As XMessage
+        If data.Count <= 5 Then Return Nothing
+        Dim Frame As Byte() = data.Take(BitConverter.ToInt32(data.ToArray, 1) + 6).ToArray
+        If Not IsMessageComplete(Frame) Then Return Nothing
+        data.RemoveRange(0, Frame.Length)
+        Return FromByteArray(Frame)
+    End Function
+
     Public Shared Function FromByteArray(ByVal data As Byte()) As XMessage
         ' Expects a complete frame and skips the 5 header bytes and the trailing EOF.
         Return New XMessage(XElement.Parse(Encoding.UTF8.GetString(data, 5, data.Length - 6)))

@@ -244,14 +244,12 @@ Partial Public Class fMain
                     Exit While
                 End If
                 ' A message can arrive over several reads, and a read can end one message and begin
-                ' the next, so bytes build up and each complete frame at their front, as long as
-                ' the payload length in bytes 1 to 4 gives, is taken off in turn.
+                ' the next, so bytes build up and each complete message at their front is taken off
+                ' in turn.
                 received.AddRange(data.Take(read))
-                Do While received.Count > 5
-                    Dim Frame As Byte() = received.Take(BitConverter.ToInt32(received.ToArray, 1) + 6).ToArray
-                    If Not XMessage.IsMessageComplete(Frame) Then Exit Do
-                    received.RemoveRange(0, Frame.Length)
-                    Dim XM = XMessage.FromByteArray(Frame)
+                Do
+                    Dim XM = XMessage.TakeMessage(received)
+                    If XM Is Nothing Then Exit Do
                     If XM.Element.Name = "TextMessage" Then
                         If XM.Element.@text1 = "ACK" Then
                             tsslReceived.Text = "Procedure received by server"

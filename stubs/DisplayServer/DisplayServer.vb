@@ -26,13 +26,11 @@ Module DisplayServer
                 Dim Read As Integer = Stream.Read(Data, 0, Data.Length)
                 If Read <= 0 Then Return
                 Received.AddRange(Data.Take(Read))
-                ' A read can end one frame and begin the next: each complete frame at the front,
-                ' as long as its payload length in bytes 1 to 4 gives, is taken off in turn.
-                Do While Received.Count > 5
-                    Dim Frame As Byte() = Received.Take(BitConverter.ToInt32(Received.ToArray, 1) + 6).ToArray
-                    If Not XMessage.IsMessageComplete(Frame) Then Exit Do
-                    Received.RemoveRange(0, Frame.Length)
-                    Dim Answer As String = Show(XMessage.FromByteArray(Frame))
+                ' Each complete frame at the front is answered in turn.
+                Do
+                    Dim Message As XMessage = XMessage.TakeMessage(Received)
+                    If Message Is Nothing Then Exit Do
+                    Dim Answer As String = Show(Message)
                     Dim Reply As Byte() = New XMessage(<TextMessage text1=<%= Answer %>/>).ToByteArray
                     Stream.Write(Reply, 0, Reply.Length)
                 Loop
