@@ -6,7 +6,7 @@ Public Class DgQuestion
     Private Sub BuYes_Click(sender As Object, e As EventArgs) Handles BuYes.Click
         ' Case-insensitive match, so "delete" or "DELETE" also confirms; surrounding spaces make
         ' it fail.
-        If TbAnswer.Text.ToUpper = "Delete".ToUpper Then
+        If TbAnswer.Text.ToUpper = "DELETE" Then
             DialogResult = DialogResult.Yes
             Close()
         Else

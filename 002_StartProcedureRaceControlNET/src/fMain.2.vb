@@ -148,8 +148,7 @@ Partial Public Class fMain
             ' Selecting the new profile loads its values into the controls through
             ' SelectedIndexChanged.
             CbProfile.SelectedItem = AskAnswer.Answer
-            Dim L As Object = GlobalDatas.Profiles.Values.ToList
-            CSerialization.Serialize(L, "Profiles")
+            CSerialization.Serialize(GlobalDatas.Profiles.Values.ToList, "Profiles")
             tbStart_TextChanged(Me, New EventArgs())
         End If
     End Sub
@@ -204,8 +203,7 @@ Partial Public Class fMain
             CbShow(N).Visible = False
             If N < 15 Then TbPlus(N).ReadOnly = True
         Next
-        Dim L As Object = GlobalDatas.Profiles.Values.ToList
-        CSerialization.Serialize(L, "Profiles")
+        CSerialization.Serialize(GlobalDatas.Profiles.Values.ToList, "Profiles")
         tbStart_TextChanged(Me, New EventArgs())
     End Sub
 
@@ -230,7 +228,7 @@ Partial Public Class fMain
     ''' </summary>
     Private Async Sub Connect()
         Connecting = True
-        Try 'Try catch because when the foam must be closed , an exception occur
+        Try 'Try catch because when the form must be closed , an exception occur
             client = New TcpClient
             Await client.ConnectAsync(Net.IPAddress.Parse(My.Settings.IP), portNumber)
             If Not client.Connected Then Return
@@ -302,7 +300,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Delegate Sub TbCoundownDelegate(ByVal I As Integer, ByVal C As Color)
+    Private Delegate Sub TbCountDownDelegate(ByVal I As Integer, ByVal C As Color)
 
     ''' <summary>
     ''' Time left until the step's time today; zero when the step has no complete time.
@@ -345,7 +343,7 @@ Partial Public Class fMain
     Private Sub BackgroundWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker.DoWork
         For K As Integer = 1 To 6
             For Each I As Integer In e.Argument
-                Invoke(New TbCoundownDelegate(AddressOf SetCountDownColor), I, If(K Mod 2 = 1, Color.Red, Color.Black))
+                Invoke(New TbCountDownDelegate(AddressOf SetCountDownColor), I, If(K Mod 2 = 1, Color.Red, Color.Black))
             Next
             Threading.Thread.Sleep(250)
         Next
